@@ -33,4 +33,12 @@ Public Class PagesTests
         Assert.Equal("Your e-mail address|watermarked", Await BoxAsync(page, "tbEmail"))
     End Function
 
+    <Fact>
+    Public Async Function EasyThemeShowsBothBoxesEmpty() As Task
+        Dim page = Await site.Browser.NewPageAsync()
+        Await page.GoToAsync(site.Address & "easyTheme.aspx")
+        Assert.Equal("|", Await BoxAsync(page, "tbLoginName"))
+        Assert.Equal("|", Await BoxAsync(page, "tbEmail"))
+    End Function
+
 End Class
