@@ -40,4 +40,3 @@ AjaxControlToolkit.TextBoxWatermarkBehavior.prototype = {
 };
 
 AjaxControlToolkit.TextBoxWatermarkBehavior.registerClass("AjaxControlToolkit.TextBoxWatermarkBehavior", Sys.UI.Behavior);
-if (typeof (Sys) !== "undefined") Sys.Application.notifyScriptLoaded();
