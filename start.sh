@@ -20,7 +20,6 @@ http {
         listen 127.0.0.1:$PORT;
         location / {
             include /etc/nginx/fastcgi_params;
-            fastcgi_param PATH_INFO "";
             fastcgi_param SCRIPT_FILENAME \$document_root\$fastcgi_script_name;
             fastcgi_pass 127.0.0.1:$FASTCGI_PORT;
         }

@@ -1,6 +1,3 @@
-Imports System.IO
-Imports System.Net.Http
-
 ''' <summary>
 ''' Starts the site with the README's start command and a headless Chromium, and stops both after the tests.
 ''' </summary>

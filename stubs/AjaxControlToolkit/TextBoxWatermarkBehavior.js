@@ -15,10 +15,6 @@ AjaxControlToolkit.TextBoxWatermarkBehavior.prototype = {
         $addHandlers(box, { focus: this._hide, blur: this._show }, this);
         if (document.activeElement !== box) this._show();
     },
-    dispose: function () {
-        $clearHandlers(this.get_element());
-        AjaxControlToolkit.TextBoxWatermarkBehavior.callBaseMethod(this, "dispose");
-    },
     _show: function () {
         var box = this.get_element();
         if (box.value !== "") return;
