@@ -11,7 +11,7 @@
 <body>
     <form id="form1" runat="server">
         <asp:ScriptManager ID="sm" runat="server" />
-        <ajaxToolkit:TextBoxWatermarkExtender ID="tbWMEX_ProcName" runat="server" TargetControlID="tbLoginName"
+        <ajaxToolkit:TextBoxWatermarkExtender ID="tbWMEX_LoginName" runat="server" TargetControlID="tbLoginName"
             WatermarkText="Your login name" WatermarkCssClass="watermarked" />
         <p><asp:TextBox ID="tbLoginName" runat="server" /></p>
         <ajaxToolkit:TextBoxWatermarkExtender ID="TextBoxWatermarkExtender1" runat="server" TargetControlID="tbEmail"

@@ -31,13 +31,13 @@ Partial Public Class _Default
     Protected WithEvents sm As Global.System.Web.UI.ScriptManager
 
     '''<summary>
-    '''tbWMEX_ProcName control.
+    '''tbWMEX_LoginName control.
     '''</summary>
     '''<remarks>
     '''Auto-generated field.
     '''To modify move field declaration from designer file to code-behind file.
     '''</remarks>
-    Protected WithEvents tbWMEX_ProcName As Global.AjaxControlToolkit.TextBoxWatermarkExtender
+    Protected WithEvents tbWMEX_LoginName As Global.AjaxControlToolkit.TextBoxWatermarkExtender
 
     '''<summary>
     '''tbLoginName control.
