@@ -23,7 +23,7 @@ Public Class Site
         Browser = Await Puppeteer.LaunchAsync(New LaunchOptions With {
             .Headless = True,
             .ExecutablePath = "/usr/bin/chromium",
-            .Args = {"--no-sandbox", "--disable-gpu", "--disable-background-networking", "--disable-component-update", "--disable-sync"}})
+            .Args = {"--no-sandbox"}})
     End Function
 
     Public Async Function DisposeAsync() As Task Implements IAsyncLifetime.DisposeAsync
